@@ -90,7 +90,7 @@ Err1:
         Dim Colour As Integer = Val("&h" & Me.Controls("txtPlayer" & 4).Text)
         SetColour(Colour, 4)
     End Sub
-    Private Sub lblPlayer5_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblPlayer5.DoubleClick
+    Private Sub lblPlayer5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblPlayer5.Click
         Dim Colour As Integer = Val("&h" & Me.Controls("txtPlayer" & 5).Text)
         SetColour(Colour, 5)
     End Sub
