@@ -35,10 +35,12 @@ Public Class Form1
             butLoad.Enabled = False
             butSave.Enabled = True
         Else
+            fs.Close()
             MsgBox("Error: Stars 2.6JRC4 is 3,344,384 in length")
         End If
         Exit Sub
 Err1:
+        If fs IsNot Nothing Then fs.Close()
         MsgBox(Err1$)
     End Sub
     ''' <summary>

@@ -102,8 +102,10 @@ Public Class Form1Tests
             Assert.Equal(2, DialogsClosed)
             Assert.False(form.Controls("butSave").Enabled)
 
-            Load(form, TempExe(1))
+            Dim wrongLength = TempExe(1)
+            Load(form, wrongLength)
             Assert.Equal(3, DialogsClosed)
+            IO.File.OpenWrite(wrongLength).Dispose()
             Assert.False(form.Controls("butSave").Enabled)
             Assert.Equal("FFFFFF", form.Controls("txtPlayer1").Text)
         End Using
